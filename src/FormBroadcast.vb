@@ -63,7 +63,7 @@ Public Class FormBroadcast
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Dim writer As System.IO.StreamWriter
-        writer = New System.IO.StreamWriter("Resource\broadcast.txt")
+        writer = New System.IO.StreamWriter("Resource/broadcast.txt")
         ' The file is twelve lines in a fixed order: three check states, six texts, three sound
         ' paths. FormBroadcast_Load reads them back in the same order, so both must change
         ' together.
@@ -102,7 +102,7 @@ Public Class FormBroadcast
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Try
-            System.IO.File.Delete("Resource\broadcast.txt")
+            System.IO.File.Delete("Resource/broadcast.txt")
         Catch
         End Try
         ' Closing raises FormClosing, which shows FormStart again.
@@ -143,10 +143,10 @@ Public Class FormBroadcast
     End Sub
 
     Public Sub FormBroadcast_Load(sender As Object, e As EventArgs) Handles Me.Load
-        If System.IO.File.Exists("Resource\broadcast.txt") = True Then
+        If System.IO.File.Exists("Resource/broadcast.txt") = True Then
             Try
                 Dim reader As System.IO.StreamReader
-                reader = New System.IO.StreamReader("Resource\broadcast.txt")
+                reader = New System.IO.StreamReader("Resource/broadcast.txt")
                 ' Setting each check box raises its CheckedChanged handler. Loading in the order
                 ' 1, 2, 3 lets each box reveal the next panel before that panel's box is set.
                 CheckBox1.Checked = CBool(reader.ReadLine)

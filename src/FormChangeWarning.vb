@@ -3,7 +3,7 @@ Imports System.IO
 Public Class FormChangeWarning
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
-            My.Computer.Audio.Play("Resource\警示音.wav")
+            My.Computer.Audio.Play("Resource/警示音.wav")
         Catch
 
         End Try
@@ -11,7 +11,7 @@ Public Class FormChangeWarning
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Try
-            My.Computer.Audio.Play("Resource\開門聲.wav")
+            My.Computer.Audio.Play("Resource/開門聲.wav")
         Catch
 
         End Try
@@ -19,7 +19,7 @@ Public Class FormChangeWarning
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Try
-            My.Computer.Audio.Play("Resource\關門聲.wav")
+            My.Computer.Audio.Play("Resource/關門聲.wav")
         Catch
 
         End Try
@@ -49,7 +49,7 @@ Public Class FormChangeWarning
                 Try
                     ' The relative path resolves against the current working directory, and True
                     ' overwrites the existing sound the play buttons read.
-                    File.Copy(OpenFileDialog1.FileName, "Resource\" + name + ".wav", True)
+                    File.Copy(OpenFileDialog1.FileName, "Resource/" + name + ".wav", True)
                     MessageBox.Show("更改成功！", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Catch
                     MessageBox.Show("更改失敗！", "", MessageBoxButtons.OK, MessageBoxIcon.Error)

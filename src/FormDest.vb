@@ -16,7 +16,7 @@ Public Class FormDest
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ' Line order (name, English name, WAV path) must match the three ReadLine calls in
         ' FormDest_Load.
-        Dim outFile As New StreamWriter("Resource\dest.txt")
+        Dim outFile As New StreamWriter("Resource/dest.txt")
         outFile.WriteLine(TextBox1.Text)
         outFile.WriteLine(TextBox2.Text)
         outFile.WriteLine(Label3.Text)
@@ -27,7 +27,7 @@ Public Class FormDest
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Try
-            File.Delete("Resource\dest.txt")
+            File.Delete("Resource/dest.txt")
         Catch
         End Try
         Me.Close()
@@ -37,9 +37,9 @@ Public Class FormDest
     Public Sub FormDest_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Cleared first so no stale path shows when the file is missing or unreadable.
         Label3.Text = ""
-        If File.Exists("Resource\dest.txt") Then
+        If File.Exists("Resource/dest.txt") Then
             Try
-                Dim inFile As New StreamReader("Resource\dest.txt")
+                Dim inFile As New StreamReader("Resource/dest.txt")
                 TextBox1.Text = inFile.ReadLine()
                 TextBox2.Text = inFile.ReadLine()
                 Label3.Text = inFile.ReadLine()
