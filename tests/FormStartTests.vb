@@ -13,6 +13,7 @@ Public Class FormStartTests
             Sub()
                 Dim seen As New List(Of String)
                 Dim stepNumber = 0
+                Dim modal = False
                 Dim timer As New Timer With {.Interval = 100}
                 AddHandler timer.Tick,
                     Sub()
@@ -26,7 +27,10 @@ Public Class FormStartTests
                             Case 3 : Click(start, "Button2")
                             Case 4 : Click(shown.OfType(Of FormBroadcast)().First(), "Button4")
                             Case 5 : start.BeginInvoke(New MethodInvoker(Sub() Click(start, "Button3")))
-                            Case 6 : shown.OfType(Of FormChangeWarning)().First().Close()
+                            Case 6
+                                Dim warning = shown.OfType(Of FormChangeWarning)().First()
+                                modal = warning.Modal
+                                warning.Close()
                             Case 7 : start.Close()
                             Case 8 : timer.Stop() : Application.ExitThread()
                         End Select
@@ -37,6 +41,7 @@ Public Class FormStartTests
 
                 timer.Dispose()
                 Assert.Equal({"FormStart", "FormDest", "FormStart", "FormBroadcast", "FormStart", "FormStart,FormChangeWarning", "FormStart"}, seen)
+                Assert.True(modal)
                 Assert.True(File.Exists("Resource/dest.txt"))
             End Sub)
     End Sub
