@@ -289,6 +289,7 @@ Partial Class FormBroadcast
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        Me.OpenFileDialog1.RestoreDirectory = True
         '
         'FormBroadcast
         '

@@ -144,8 +144,8 @@ Public Class FormBroadcast
 
     Public Sub FormBroadcast_Load(sender As Object, e As EventArgs) Handles Me.Load
         If System.IO.File.Exists("Resource/broadcast.txt") = True Then
+            Dim reader As System.IO.StreamReader = Nothing
             Try
-                Dim reader As System.IO.StreamReader
                 reader = New System.IO.StreamReader("Resource/broadcast.txt")
                 ' Setting each check box raises its CheckedChanged handler. Loading in the order
                 ' 1, 2, 3 lets each box reveal the next panel before that panel's box is set.
@@ -172,6 +172,7 @@ Public Class FormBroadcast
                 End If
                 reader.Close()
             Catch
+                If reader IsNot Nothing Then reader.Close()
             End Try
         End If
     End Sub

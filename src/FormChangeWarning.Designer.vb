@@ -118,6 +118,7 @@ Partial Class FormChangeWarning
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        Me.OpenFileDialog1.RestoreDirectory = True
         '
         'FormChangeWarning
         '

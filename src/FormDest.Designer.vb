@@ -105,6 +105,7 @@ Partial Class FormDest
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        Me.OpenFileDialog1.RestoreDirectory = True
         '
         'FormDest
         '
