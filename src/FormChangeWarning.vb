@@ -44,8 +44,8 @@ Public Class FormChangeWarning
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Takes the last three characters as the extension, so "C:\a\door.wav" gives "wav";
             ' only all-upper or all-lower case passes.
-            Dim fileName = OpenFileDialog1.FileName.Substring(OpenFileDialog1.FileName.Length - 3, 3)
-            If fileName = "WAV" Or fileName = "wav" Then
+            Dim ext = OpenFileDialog1.FileName.Substring(OpenFileDialog1.FileName.Length - 3, 3)
+            If ext = "WAV" Or ext = "wav" Then
                 Try
                     ' The relative path resolves against the current working directory, and True
                     ' overwrites the existing sound the play buttons read.
