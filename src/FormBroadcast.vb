@@ -158,17 +158,17 @@ Public Class FormBroadcast
                 TextBox4.Text = reader.ReadLine
                 TextBox5.Text = reader.ReadLine
                 TextBox6.Text = reader.ReadLine
-                Dim strTmpButtonName As String = reader.ReadLine
-                If strTmpButtonName <> "0" Then
-                    Button1.Text = "已選擇" & strTmpButtonName
+                Dim soundPath As String = reader.ReadLine
+                If soundPath <> "0" Then
+                    Button1.Text = "已選擇" & soundPath
                 End If
-                strTmpButtonName = reader.ReadLine
-                If strTmpButtonName <> "0" Then
-                    Button2.Text = "已選擇" & strTmpButtonName
+                soundPath = reader.ReadLine
+                If soundPath <> "0" Then
+                    Button2.Text = "已選擇" & soundPath
                 End If
-                strTmpButtonName = reader.ReadLine
-                If strTmpButtonName <> "0" Then
-                    Button3.Text = "已選擇" & strTmpButtonName
+                soundPath = reader.ReadLine
+                If soundPath <> "0" Then
+                    Button3.Text = "已選擇" & soundPath
                 End If
                 reader.Close()
             Catch
